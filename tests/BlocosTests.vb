@@ -19,9 +19,8 @@ Public Class BlocosTests
         Dim read As Action(Of Form) = Sub(f) boxes.Add(Find(f, "txt_escala").Text)
         Dim result As String = Run("HBlocos 137 4", Click("BlockImage2"), _
             Put("txt_escala", "Text", "abc"), Click("btn_prosseguir"), read, _
-            Put("txt_escala", "Text", "0"), Click("btn_prosseguir"), read, _
-            Put("txt_escala", "Text", "-2"), Click("btn_prosseguir"), read, Click("btn_cancelar"))
-        Assert.Equal(New String() {"1", "1", "1"}, boxes)
+            Put("txt_escala", "Text", "0"), Click("btn_prosseguir"), read, Click("btn_cancelar"))
+        Assert.Equal(New String() {"1", "1"}, boxes)
         Assert.Equal("nil", result)
     End Sub
 

@@ -42,8 +42,10 @@ Public Module Dialog
                 If top.GetType().Name = "MessageBoxForm" Then
                     Messages.Add(CStr(top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(top)))
                     top.Close()
-                ElseIf done < steps.Length Then
-                    Opened = True
+                    Return
+                End If
+                Opened = True
+                If done < steps.Length Then
                     done += 1
                     top.BeginInvoke(steps(done - 1), top)
                 Else

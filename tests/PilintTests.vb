@@ -1,14 +1,17 @@
 Public Class PilintTests
     <Fact()> _
     Public Sub PickedCornerIsReturnedWithTheSizes()
-        Dim result As String = Run("Pilint 137", MouseDown(200, 200), Put("txt_x", "Text", "25"), Put("txt_y", "Text", "30"), Click("btn_prosseguir"))
+        Dim label As String = Nothing
+        Dim result As String = Run("Pilint 137", MouseDown(200, 200), Sub(f) label = Find(f, "lbl_informacao").Text, _
+            Put("txt_x", "Text", "25"), Put("txt_y", "Text", "30"), Click("btn_prosseguir"))
         Assert.Equal("(4 25.0 30.0)", result)
+        Assert.Equal("Inserir pelo vértice inferior direito", label)
     End Sub
 
     <Fact()> _
-    Public Sub EachQuadrantGivesItsCornerAndLabel()
+    Public Sub EachOtherQuadrantGivesItsCornerAndLabel()
         For Each corner In {Tuple.Create(30, 30, "(1 10.0 10.0)", "superior esquerdo"), Tuple.Create(200, 30, "(2 10.0 10.0)", "superior direito"), _
-                            Tuple.Create(30, 200, "(3 10.0 10.0)", "inferior esquerdo"), Tuple.Create(200, 200, "(4 10.0 10.0)", "inferior direito")}
+                            Tuple.Create(30, 200, "(3 10.0 10.0)", "inferior esquerdo")}
             Dim label As String = Nothing
             Assert.Equal(corner.Item3, Run("Pilint 137", MouseDown(corner.Item1, corner.Item2), Sub(f) label = Find(f, "lbl_informacao").Text, _
                 Put("txt_x", "Text", "10"), Put("txt_y", "Text", "10"), Click("btn_prosseguir")))
