@@ -9,6 +9,12 @@ Partial Class Blocos
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' The block pictures that Load read from disk go with the form.
+            If disposing Then
+                For Each pic As PictureBox In Controls.OfType(Of PictureBox)()
+                    If pic.Image IsNot Nothing Then pic.Image.Dispose()
+                Next
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try

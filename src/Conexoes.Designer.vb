@@ -9,6 +9,8 @@ Partial Class Conexoes
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' The last preview loaded from disk goes with the form.
+            If disposing AndAlso img_conexao.Image IsNot Nothing Then img_conexao.Image.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -49,10 +49,11 @@ Public Class Conexoes
             Case 9
                 arquivo_dat = "C:\Hidra2000\Dat\Curvas.dat"
         End Select
-        ' Hide the old preview and empty the item list first, so a family with no catalog file
-        ' leaves nothing stale on screen.
+        ' Hide the old preview, empty the item list and forget the old item first, so a family
+        ' with no catalog file leaves nothing stale on screen or in plotagem.
         img_conexao.Visible = False
         list_item.Items.Clear()
+        plotagem = ""
         If Dir(arquivo_dat, vbNormal) = "" Then Exit Sub
         Dim num_arquivo As Short
         Dim Zuffer As String
@@ -72,6 +73,7 @@ Public Class Conexoes
         ' The preview is the GIF named after the item, so item X shows X.gif; with no such file
         ' the picture stays hidden, but the item is still taken.
         If Dir("c:\Hidra2000\Png\" & peça & ".gif", vbNormal) <> "" Then
+            If img_conexao.Image IsNot Nothing Then img_conexao.Image.Dispose()
             img_conexao.Image = Image.FromFile("C:\Hidra2000\Png\" & peça & ".gif")
             img_conexao.Refresh()
             img_conexao.Visible = True

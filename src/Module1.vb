@@ -54,6 +54,7 @@ Public Class LispCommands
             conexao = Nothing
             Return result
         Else
+            conexao.Dispose()
             Return Nothing
         End If
     End Function
@@ -119,6 +120,7 @@ Public Class LispCommands
             frm_blocos = Nothing
             Return result
         Else
+            frm_blocos.Dispose()
             Return Nothing
         End If
     End Function
@@ -148,6 +150,7 @@ Public Class LispCommands
             pl = Nothing
             Return result
         Else
+            pl.Dispose()
             Return Nothing
         End If
     End Function

@@ -9,16 +9,17 @@ Public Class ConexoesTests
     End Sub
 
     <Fact()> _
-    Public Sub PickingAFamilyListsItsCatalogAndHidesTheOldPreview()
+    Public Sub PickingAFamilyListsItsCatalogAndDropsTheOldPreviewAndItem()
         Dim items As New List(Of String)
         Dim preview As Boolean = True
-        Run("HConexoes 137", Put("list_family", "SelectedIndex", 6), Put("list_item", "SelectedIndex", 0), Put("list_family", "SelectedIndex", 9), _
+        Dim result As String = Run("HConexoes 137", Put("list_family", "SelectedIndex", 6), Put("list_item", "SelectedIndex", 0), Put("list_family", "SelectedIndex", 9), _
             Sub(f)
                 items.AddRange(CType(Find(f, "list_item"), ListBox).Items.Cast(Of String)())
                 preview = Find(f, "img_conexao").Visible
-            End Sub, Click("txt_cancelar"))
+            End Sub, Click("txt_prosseguir"), Click("txt_cancelar"))
         Assert.Equal(New String() {"CURVA45-100", "CURVA90-50", "CURVA90-100"}, items)
         Assert.False(preview)
+        Assert.Equal("nil", result)
     End Sub
 
     <Fact()> _
