@@ -26,9 +26,9 @@ Partial Class Conexoes
     Private Sub InitializeComponent()
         Me.list_family = New System.Windows.Forms.ListBox
         Me.list_item = New System.Windows.Forms.ListBox
-        Me.txt_help = New System.Windows.Forms.Button
-        Me.txt_cancelar = New System.Windows.Forms.Button
-        Me.txt_prosseguir = New System.Windows.Forms.Button
+        Me.btn_help = New System.Windows.Forms.Button
+        Me.btn_cancelar = New System.Windows.Forms.Button
+        Me.btn_prosseguir = New System.Windows.Forms.Button
         Me.img_conexao = New System.Windows.Forms.PictureBox
         Me.Label1 = New System.Windows.Forms.Label
         CType(Me.img_conexao, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -55,38 +55,38 @@ Partial Class Conexoes
         Me.list_item.Size = New System.Drawing.Size(172, 394)
         Me.list_item.TabIndex = 2
         '
-        'txt_help
+        'btn_help
         '
-        Me.txt_help.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_help.ForeColor = System.Drawing.Color.Teal
-        Me.txt_help.Location = New System.Drawing.Point(11, 458)
-        Me.txt_help.Name = "txt_help"
-        Me.txt_help.Size = New System.Drawing.Size(122, 35)
-        Me.txt_help.TabIndex = 3
-        Me.txt_help.Text = "Como usar"
-        Me.txt_help.UseVisualStyleBackColor = True
+        Me.btn_help.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_help.ForeColor = System.Drawing.Color.Teal
+        Me.btn_help.Location = New System.Drawing.Point(11, 458)
+        Me.btn_help.Name = "btn_help"
+        Me.btn_help.Size = New System.Drawing.Size(122, 35)
+        Me.btn_help.TabIndex = 3
+        Me.btn_help.Text = "Como usar"
+        Me.btn_help.UseVisualStyleBackColor = True
         '
-        'txt_cancelar
+        'btn_cancelar
         '
-        Me.txt_cancelar.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_cancelar.ForeColor = System.Drawing.Color.Teal
-        Me.txt_cancelar.Location = New System.Drawing.Point(156, 458)
-        Me.txt_cancelar.Name = "txt_cancelar"
-        Me.txt_cancelar.Size = New System.Drawing.Size(122, 35)
-        Me.txt_cancelar.TabIndex = 4
-        Me.txt_cancelar.Text = "Cancelar"
-        Me.txt_cancelar.UseVisualStyleBackColor = True
+        Me.btn_cancelar.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_cancelar.ForeColor = System.Drawing.Color.Teal
+        Me.btn_cancelar.Location = New System.Drawing.Point(156, 458)
+        Me.btn_cancelar.Name = "btn_cancelar"
+        Me.btn_cancelar.Size = New System.Drawing.Size(122, 35)
+        Me.btn_cancelar.TabIndex = 4
+        Me.btn_cancelar.Text = "Cancelar"
+        Me.btn_cancelar.UseVisualStyleBackColor = True
         '
-        'txt_prosseguir
+        'btn_prosseguir
         '
-        Me.txt_prosseguir.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt_prosseguir.ForeColor = System.Drawing.Color.Teal
-        Me.txt_prosseguir.Location = New System.Drawing.Point(301, 458)
-        Me.txt_prosseguir.Name = "txt_prosseguir"
-        Me.txt_prosseguir.Size = New System.Drawing.Size(122, 35)
-        Me.txt_prosseguir.TabIndex = 5
-        Me.txt_prosseguir.Text = "Prosseguir"
-        Me.txt_prosseguir.UseVisualStyleBackColor = True
+        Me.btn_prosseguir.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn_prosseguir.ForeColor = System.Drawing.Color.Teal
+        Me.btn_prosseguir.Location = New System.Drawing.Point(301, 458)
+        Me.btn_prosseguir.Name = "btn_prosseguir"
+        Me.btn_prosseguir.Size = New System.Drawing.Size(122, 35)
+        Me.btn_prosseguir.TabIndex = 5
+        Me.btn_prosseguir.Text = "Prosseguir"
+        Me.btn_prosseguir.UseVisualStyleBackColor = True
         '
         'img_conexao
         '
@@ -113,9 +113,9 @@ Partial Class Conexoes
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(430, 505)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.txt_prosseguir)
-        Me.Controls.Add(Me.txt_cancelar)
-        Me.Controls.Add(Me.txt_help)
+        Me.Controls.Add(Me.btn_prosseguir)
+        Me.Controls.Add(Me.btn_cancelar)
+        Me.Controls.Add(Me.btn_help)
         Me.Controls.Add(Me.list_item)
         Me.Controls.Add(Me.list_family)
         Me.Controls.Add(Me.img_conexao)
@@ -134,8 +134,8 @@ Partial Class Conexoes
     Friend WithEvents img_conexao As System.Windows.Forms.PictureBox
     Friend WithEvents list_family As System.Windows.Forms.ListBox
     Friend WithEvents list_item As System.Windows.Forms.ListBox
-    Friend WithEvents txt_help As System.Windows.Forms.Button
-    Friend WithEvents txt_cancelar As System.Windows.Forms.Button
-    Friend WithEvents txt_prosseguir As System.Windows.Forms.Button
+    Friend WithEvents btn_help As System.Windows.Forms.Button
+    Friend WithEvents btn_cancelar As System.Windows.Forms.Button
+    Friend WithEvents btn_prosseguir As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
 End Class

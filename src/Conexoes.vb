@@ -7,7 +7,7 @@ Imports System.Drawing
 ''' </summary>
 Public Class Conexoes
 
-    Private Sub txt_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_help.Click
+    Private Sub btn_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_help.Click
         MsgBox("Como usar:" & vbCrLf & vbCrLf & vbCrLf & "Selecione um tipo de produto na lista à esquerda, na parte inferior do quadro de diálogo. Em seguida, clique no item desejado, na lista à direita. Clique em prosseguir e siga as instruções no prompt de comandos do AutoCAD", vbExclamation + vbOKOnly, "E.Velsavio Software")
     End Sub
 
@@ -15,7 +15,7 @@ Public Class Conexoes
     ''' Cancel sets ret_int to -1, so the ret_int &gt; -1 test in HConexoes fails and the command
     ''' returns nil even if an item was picked.
     ''' </summary>
-    Private Sub txt_cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_cancelar.Click
+    Private Sub btn_cancelar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_cancelar.Click
         continuar = False
         ret_int = -1
         Me.Close()
@@ -89,7 +89,7 @@ Public Class Conexoes
         plotagem = ""
     End Sub
 
-    Private Sub txt_prosseguir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_prosseguir.Click
+    Private Sub btn_prosseguir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_prosseguir.Click
         ' Close only once both a family (ret_int of 0 or more) and an item (non-empty plotagem)
         ' are chosen; otherwise the click does nothing.
         If ret_int > -1 And Len(plotagem) > 0 Then Me.Close()

@@ -3,7 +3,7 @@ Public Class ConexoesTests
     Public Sub PickedFamilyAndItemAreReturned()
         Dim preview As Boolean = False
         Dim result As String = Run("HConexoes 137", Put("list_family", "SelectedIndex", 6), Put("list_item", "SelectedIndex", 1), _
-            Sub(f) preview = Find(f, "img_conexao").Visible AndAlso Find(f, "img_conexao").Image IsNot Nothing, Click("txt_prosseguir"))
+            Sub(f) preview = Find(f, "img_conexao").Visible AndAlso Find(f, "img_conexao").Image IsNot Nothing, Click("btn_prosseguir"))
         Assert.Equal("(6 ""RED-75x50"")", result)
         Assert.True(preview)
     End Sub
@@ -16,7 +16,7 @@ Public Class ConexoesTests
             Sub(f)
                 items.AddRange(CType(Find(f, "list_item"), ListBox).Items.Cast(Of String)())
                 preview = Find(f, "img_conexao").Visible
-            End Sub, Click("txt_prosseguir"), Click("txt_cancelar"))
+            End Sub, Click("btn_prosseguir"), Click("btn_cancelar"))
         Assert.Equal(New String() {"CURVA45-100", "CURVA90-50", "CURVA90-100"}, items)
         Assert.False(preview)
         Assert.Equal("nil", result)
@@ -26,9 +26,9 @@ Public Class ConexoesTests
     Public Sub ProsseguirStaysOpenUntilAnItemIsPickedAndCancelarGivesNil()
         Dim open As New List(Of Boolean)
         Dim read As Action(Of Form) = Sub(f) open.Add(f.Visible)
-        Dim result As String = Run("HConexoes 137", Click("txt_prosseguir"), read, _
-            Put("list_family", "SelectedIndex", 2), Click("txt_prosseguir"), read, _
-            Put("list_item", "SelectedIndex", 0), Click("txt_cancelar"))
+        Dim result As String = Run("HConexoes 137", Click("btn_prosseguir"), read, _
+            Put("list_family", "SelectedIndex", 2), Click("btn_prosseguir"), read, _
+            Put("list_item", "SelectedIndex", 0), Click("btn_cancelar"))
         Assert.Equal(New Boolean() {True, True}, open)
         Assert.Equal("nil", result)
     End Sub

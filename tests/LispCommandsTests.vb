@@ -9,7 +9,7 @@ Public Class LispCommandsTests
 
     <Fact()> _
     Public Sub ComoUsarShowsHelpAndCancelarGivesNil()
-        For Each buttons In {Tuple.Create("HConexoes 137", "txt_help", "txt_cancelar"), Tuple.Create("HBlocos 137 4", "btn_help", "btn_cancelar"), Tuple.Create("Pilint 137", "btn_help", "btn_cancelar")}
+        For Each buttons In {Tuple.Create("HConexoes 137", "btn_help", "btn_cancelar"), Tuple.Create("HBlocos 137 4", "btn_help", "btn_cancelar"), Tuple.Create("Pilint 137", "btn_help", "btn_cancelar")}
             Assert.Equal("nil", Run(buttons.Item1, Click(buttons.Item2), Click(buttons.Item3)))
             Assert.StartsWith("Como usar:", Assert.Single(Messages))
         Next
