@@ -56,14 +56,14 @@ Public Class Conexoes
         plotagem = ""
         If Dir(arquivo_dat, vbNormal) = "" Then Exit Sub
         Dim num_arquivo As Short
-        Dim Zuffer As String
+        Dim linha As String
         num_arquivo = CShort(FreeFile())
         FileOpen(num_arquivo, arquivo_dat, OpenMode.Input)
         ' Each line of the catalog file becomes one item, and that text is later both the preview
         ' file name and the value returned to the script.
         Do While Not EOF(num_arquivo)
-            Zuffer = LineInput(num_arquivo)
-            list_item.Items.Add(Zuffer)
+            linha = LineInput(num_arquivo)
+            list_item.Items.Add(linha)
         Loop
         FileClose(num_arquivo)
     End Sub
