@@ -10,10 +10,9 @@ Public Class Blocos
     Private marray(35) As String
     '
     Private Sub Blocos_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' nlin1 holds the file number from FreeFile. nlin2 is first the loop index for clearing
-        ' marray, then the next slot to fill while reading, so it ends as the count of stored
-        ' names, never above 36.
-        Dim nlin1 As Int16
+        ' nlin2 is first the loop index for clearing marray, then the next slot to fill while
+        ' reading, so it ends as the count of stored names, never above 36.
+        Dim num_arquivo As Int16
         Dim nlin2 As Int16
         Dim str_img As String
         Dim f As String
@@ -28,7 +27,7 @@ Public Class Blocos
         If Dir("C:\Hidra2000\Dat\Blocos_01.dat") <> "" Then
             ' FreeFile gives the next unused file number, and FileOpen, EOF, LineInput and
             ' FileClose below must all use that same number.
-            nlin1 = FreeFile()
+            num_arquivo = FreeFile()
             '
             ' inicializar o array
             For nlin2 = 0 To 35
@@ -41,11 +40,11 @@ Public Class Blocos
             nlin2 = 0
             ' Each LineInput returns one whole line without its line break, and that text is used
             ' unchanged both as the block name and as the image file name.
-            FileOpen(nlin1, "C:\Hidra2000\Dat\Blocos_01.dat", OpenMode.Input)
+            FileOpen(num_arquivo, "C:\Hidra2000\Dat\Blocos_01.dat", OpenMode.Input)
             ' The loop runs to the end of the file, so an empty file leaves nlin2 at 0 and all 36
             ' slots at "".
-            Do While Not EOF(nlin1)
-                f = LineInput(nlin1)
+            Do While Not EOF(num_arquivo)
+                f = LineInput(num_arquivo)
                 If nlin2 < 36 Then
                     marray(nlin2) = f
                     ' imagem do bloco
@@ -142,7 +141,7 @@ Public Class Blocos
                 End If
             Loop
             ' Closing releases the file number so later FreeFile calls can hand it out again.
-            FileClose(nlin1)
+            FileClose(num_arquivo)
         End If
     End Sub
 
