@@ -9,8 +9,8 @@ Public Class LispCommandsTests
 
     <Fact()> _
     Public Sub ComoUsarShowsHelpAndCancelarGivesNil()
-        For Each buttons In {Tuple.Create("HConexoes 137", "btn_help", "btn_cancelar"), Tuple.Create("HBlocos 137 4", "btn_help", "btn_cancelar"), Tuple.Create("Pilint 137", "btn_help", "btn_cancelar")}
-            Assert.Equal("nil", Run(buttons.Item1, Click(buttons.Item2), Click(buttons.Item3)))
+        For Each commandLine In {"HConexoes 137", "HBlocos 137 4", "Pilint 137"}
+            Assert.Equal("nil", Run(commandLine, Click("btn_help"), Click("btn_cancelar")))
             Assert.StartsWith("Como usar:", Assert.Single(Messages))
         Next
     End Sub
